@@ -31,9 +31,10 @@ Public Class 自定义网址
     ''' <summary>
     ''' These are the ANSI entry points. Names and addresses are converted to the system code page
     ''' on write and read, so characters outside that code page do not round-trip.
+    ''' lpString is marshalled in only: Mono's copy-back of a ByVal String throws on a non-ASCII value.
     ''' </summary>
     Private Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpAppName As String,
-           ByVal lpKeyName As String, ByVal lpString As String,
+           ByVal lpKeyName As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpString As String,
            ByVal lpFileName As String) As Integer
 #End Region
 #Region "读INI函数"
