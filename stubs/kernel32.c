@@ -98,20 +98,16 @@ int GetPrivateProfileStringA(const char *section, const char *key, const char *f
     char *path = unix_path(file), *text = read_file(path);
     const char *section_end, *value = fallback, *value_end = fallback + strlen(fallback);
     int n;
-    if (text && !find_key(text, section, key, &section_end, &value, &value_end)) {
-        value = fallback;
-        value_end = fallback + strlen(fallback);
-    }
-    n = size > 0 ? (int)(value_end - value) : 0;
+    if (text)
+        find_key(text, section, key, &section_end, &value, &value_end);
+    n = (int)(value_end - value);
     if (n > size - 1) {
         n = size - 1;
         while (n > 0 && (value[n] & 0xC0) == 0x80)   /* cut between UTF-8 characters */
             n--;
     }
-    if (size > 0) {
-        memcpy(buffer, value, n);
-        buffer[n] = '\0';
-    }
+    memcpy(buffer, value, n);
+    buffer[n] = '\0';
     free(text);
     free(path);
     return n;
