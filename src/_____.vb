@@ -46,9 +46,9 @@ Public Class 自定义网址
            ByVal lpDefault As String,
            ByVal FileName As String) As String
         Dim strTemp As String
-        ' This makes a 256-character buffer for the API. The value is copied in with a terminating
-        ' null, so at most 255 characters come back and longer values are cut to 255.
-        strTemp = LSet(strTemp, 256)
+        ' This makes a buffer for the API one longer than an address box's MaxLength. The value is
+        ' copied in with a terminating null, so whatever a box holds comes back whole.
+        strTemp = LSet(strTemp, 32768)
         GetPrivateProfileString(Section, AppName, lpDefault, strTemp, Len(strTemp), FileName)
         ' The API always null-terminates inside the buffer. InStr is 1-based, so a value "abc"
         ' puts the null at position 4 and Left keeps 3 characters.
@@ -60,11 +60,13 @@ Public Class 自定义网址
     ''' <summary>
     ''' Despite its name, lpDefault is the value written. An empty string stores the key with an
     ''' empty value rather than deleting it, and FormClosing treats that as an empty slot.
+    ''' The API returns zero when it cannot write the file; that is thrown, for Save to report.
     ''' </summary>
     Public Function WriteINI(ByVal Section As String, ByVal AppName As String,
            ByVal lpDefault As String,
            ByVal FileName As String) As Long
         WriteINI = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
+        If WriteINI = 0 Then Throw New IOException(FileName)
     End Function
 
     ''' <summary>
@@ -406,11 +408,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         ' 编码 is a String, so the Boolean from CBool arrives as "True" or "False". Any other
         ' charset, or a spelling such as "Utf-8", takes the Else branch and decodes with
         ' Encoding.Default, the system ANSI code page.
@@ -426,8 +423,8 @@ Public Class 自定义网址
             Dim t() As String
             ' The title is the text between the first exact lowercase "<title>" and the next
             ' "</title>". "<title>Home</title>" gives "Home". Tags with attributes or in upper
-            ' case do not match. The text is neither trimmed nor HTML-decoded, so "A &amp; B" is
-            ' kept as typed in the page.
+            ' case do not match. The text is not HTML-decoded, so "A &amp; B" is kept as typed in
+            ' the page. A page without such a tag ends in the catch below.
             t = Split(buffer, "<title>")
             测试 = t(1)
             t = Split(测试, "</title>")
@@ -449,10 +446,15 @@ Public Class 自定义网址
             ' This releases the response stream opened by OpenRead.
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
         ' MaxLength 30 on the name box limits only typing, not text set in code. A longer page
-        ' title is therefore shown and later saved in full.
-        webname1.Text = 标题
+        ' title is therefore shown and later saved in full, on one line: each run of white space,
+        ' line breaks included, becomes one space.
+        webname1.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -479,11 +481,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -511,8 +508,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname2.Text = 标题
+        webname2.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -540,11 +541,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -572,8 +568,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname3.Text = 标题
+        webname3.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -601,11 +601,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -633,8 +628,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname4.Text = 标题
+        webname4.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -662,11 +661,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -694,8 +688,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname5.Text = 标题
+        webname5.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -723,11 +721,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -755,8 +748,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname6.Text = 标题
+        webname6.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -784,11 +781,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -816,8 +808,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname7.Text = 标题
+        webname7.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -845,11 +841,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -877,8 +868,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname8.Text = 标题
+        webname8.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -905,11 +900,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -937,8 +927,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname9.Text = 标题
+        webname9.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -965,11 +959,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -997,8 +986,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname10.Text = 标题
+        webname10.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -1026,11 +1019,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -1058,8 +1046,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname11.Text = 标题
+        webname11.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -1087,11 +1079,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -1119,8 +1106,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname12.Text = 标题
+        webname12.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -1148,11 +1139,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -1180,8 +1166,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname13.Text = 标题
+        webname13.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -1209,11 +1199,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -1241,8 +1226,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname14.Text = 标题
+        webname14.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>
@@ -1270,11 +1259,6 @@ Public Class 自定义网址
 
             编码 = CBool(InStr(编码测试, "utf-8") Or InStr(编码测试, "UTF-8"))
 
-        Catch
-            MsgBox("无法获取该网址标题，请手动输入。")
-            Exit Sub
-        End Try
-
         If 编码 = "True" Then
             Dim specifiedEncodingReader As StreamReader
             Dim buffer As String
@@ -1302,8 +1286,12 @@ Public Class 自定义网址
             标题 = t1(0)
             defaultEncodingReader.Close()
         End If
+        Catch
+            MsgBox("无法获取该网址标题，请手动输入。")
+            Exit Sub
+        End Try
 
-        webname15.Text = 标题
+        webname15.Text = Regex.Replace(标题, "\s+", " ").Trim()
     End Sub
 
     ''' <summary>

@@ -70,6 +70,13 @@ Public Class 自定义网址Tests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>Types text as the keyboard does, one WM_CHAR a character, so MaxLength applies.</summary>
+    Private Shared Sub TypeInto(box As TextBox, text As String)
+        For Each c In text
+            GetType(TextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
     <Fact>
     Public Sub Open_ShowsTheSavedRowsAtEveryOpening()
         WriteIni("[renmedor]", "netname1=Home", "netadd1=http://home.test/", "netname15=末行", "netadd15=http://last.test/")
@@ -121,11 +128,13 @@ Public Class 自定义网址Tests
                Box(f, "webadd7").Text = "http://seven.test/"
                Press(Box(f, "webname7"), Keys.A)
                openAfterOtherKey = f.Visible AndAlso Not File.Exists(iniFile)
+               TypeInto(Box(f, "webadd12"), "http://twelve.test/shortcut")
                Press(Box(f, "webadd12"), Keys.Enter)
            End Sub))
 
         Assert.True(openAfterOtherKey)
         Assert.Contains("netname7=Seven", File.ReadAllLines(iniFile))
+        Assert.Contains("netadd12=http://twelve.test/shortcut", File.ReadAllLines(iniFile))
         Assert.Equal("Seven", 主窗口.Bnet7.Text)
     End Sub
 
@@ -174,7 +183,9 @@ Public Class 自定义网址Tests
         Dim pages As New Dictionary(Of String, Byte()) From {
             {"/utf8", Text.Encoding.UTF8.GetBytes("<html><head><meta charset=""utf-8"" /><title>中文标题</title></head></html>")},
             {"/latin", Text.Encoding.ASCII.GetBytes("<html><head><meta content=""text/html; charset=iso-8859-1""><title>Plain page</title></head></html>")},
-            {"/none", Text.Encoding.ASCII.GetBytes("<html><head><title>No charset</title></head></html>")}}
+            {"/none", Text.Encoding.ASCII.GetBytes("<html><head><title>No charset</title></head></html>")},
+            {"/lines", Text.Encoding.UTF8.GetBytes("<meta charset=""utf-8""><title>" & vbLf & "  多行" & vbCrLf & "  标题" & vbLf & "</title>")},
+            {"/upper", Text.Encoding.UTF8.GetBytes("<meta charset=""utf-8""><TITLE>Upper</TITLE>")}}
         Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         Dim site = "http://127.0.0.1:" & CType(probe.LocalEndpoint, IPEndPoint).Port
@@ -194,13 +205,12 @@ Public Class 自定义网址Tests
                                      End Try
                                  End Sub)
 
-        Dim pasted As String() = Nothing, message As String = Nothing
+        Dim pasted As String() = Nothing, messages As New List(Of String)
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick, Sub()
                                     Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(form) form.GetType().Name = "MessageBoxForm")
                                     If box Is Nothing Then Return
-                                    closer.Stop()
-                                    message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                    messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
                                     box.Close()
                                 End Sub
         Try
@@ -213,6 +223,11 @@ Public Class 自定义网址Tests
                    Clipboard.SetText(site & "/none")
                    closer.Start()
                    f.paste5.PerformClick()
+                   Clipboard.SetText(site & "/lines")
+                   f.paste6.PerformClick()
+                   Box(f, "webname7").Text = "Kept too"
+                   Clipboard.SetText(site & "/upper")
+                   f.paste7.PerformClick()
                    pasted = Rows(f)
                    f.B取消.PerformClick()
                End Sub)
@@ -224,6 +239,8 @@ Public Class 自定义网址Tests
         Assert.Equal("中文标题|" & site & "/utf8", pasted(2))
         Assert.Equal("Plain page|" & site & "/latin", pasted(3))
         Assert.Equal("Kept|" & site & "/none", pasted(4))
-        Assert.Equal("无法获取该网址标题，请手动输入。", message)
+        Assert.Equal("多行 标题|" & site & "/lines", pasted(5))
+        Assert.Equal("Kept too|" & site & "/upper", pasted(6))
+        Assert.Equal({"无法获取该网址标题，请手动输入。", "无法获取该网址标题，请手动输入。"}, messages)
     End Sub
 End Class
