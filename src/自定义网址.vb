@@ -39,17 +39,17 @@ Public Class 自定义网址
 #End Region
 #Region "读INI函数"
     ''' <summary>
-    ''' Section is the INI section and AppName is the key. When the key or file is missing,
+    ''' Section is the INI section and KeyName is the key. When the key or file is missing,
     ''' lpDefault is returned, which is "" at every call here.
     ''' </summary>
-    Public Function GetINI(ByVal Section As String, ByVal AppName As String,
+    Public Function GetINI(ByVal Section As String, ByVal KeyName As String,
            ByVal lpDefault As String,
            ByVal FileName As String) As String
         Dim strTemp As String
         ' This makes a buffer for the API one longer than an address box's MaxLength. The value is
         ' copied in with a terminating null, so whatever a box holds comes back whole.
         strTemp = LSet(strTemp, 32768)
-        GetPrivateProfileString(Section, AppName, lpDefault, strTemp, Len(strTemp), FileName)
+        GetPrivateProfileString(Section, KeyName, lpDefault, strTemp, Len(strTemp), FileName)
         ' The API always null-terminates inside the buffer. InStr is 1-based, so a value "abc"
         ' puts the null at position 4 and Left keeps 3 characters.
         GetINI = Strings.Left(strTemp, InStr(strTemp, vbNullChar) - 1)
@@ -58,14 +58,14 @@ Public Class 自定义网址
 #Region "写INI函数"
 
     ''' <summary>
-    ''' Despite its name, lpDefault is the value written. An empty string stores the key with an
-    ''' empty value rather than deleting it, and FormClosing treats that as an empty slot.
+    ''' Value is written under KeyName. An empty string stores the key with an empty value rather
+    ''' than deleting it, and FormClosing treats that as an empty slot.
     ''' The API returns zero when it cannot write the file; that is thrown, for Save to report.
     ''' </summary>
-    Public Function WriteINI(ByVal Section As String, ByVal AppName As String,
-           ByVal lpDefault As String,
+    Public Function WriteINI(ByVal Section As String, ByVal KeyName As String,
+           ByVal Value As String,
            ByVal FileName As String) As Long
-        WriteINI = WritePrivateProfileString(Section, AppName, lpDefault, FileName)
+        WriteINI = WritePrivateProfileString(Section, KeyName, Value, FileName)
         If WriteINI = 0 Then Throw New IOException(FileName)
     End Function
 
