@@ -156,7 +156,6 @@ Partial Class 自定义网址
         Me.webadd10.ForeColor = System.Drawing.Color.Gray
         Me.webadd10.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd10.Location = New System.Drawing.Point(357, 376)
-        Me.webadd10.MaxLength = 32767
         Me.webadd10.Name = "webadd10"
         Me.webadd10.Size = New System.Drawing.Size(377, 24)
         Me.webadd10.TabIndex = 56
@@ -477,7 +476,6 @@ Partial Class 自定义网址
         Me.webadd11.ForeColor = System.Drawing.Color.Gray
         Me.webadd11.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd11.Location = New System.Drawing.Point(357, 409)
-        Me.webadd11.MaxLength = 32767
         Me.webadd11.Name = "webadd11"
         Me.webadd11.Size = New System.Drawing.Size(377, 24)
         Me.webadd11.TabIndex = 56
@@ -511,7 +509,6 @@ Partial Class 自定义网址
         Me.webadd12.ForeColor = System.Drawing.Color.Gray
         Me.webadd12.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd12.Location = New System.Drawing.Point(357, 442)
-        Me.webadd12.MaxLength = 32767
         Me.webadd12.Name = "webadd12"
         Me.webadd12.Size = New System.Drawing.Size(377, 24)
         Me.webadd12.TabIndex = 56
@@ -545,7 +542,6 @@ Partial Class 自定义网址
         Me.webadd13.ForeColor = System.Drawing.Color.Gray
         Me.webadd13.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd13.Location = New System.Drawing.Point(357, 475)
-        Me.webadd13.MaxLength = 32767
         Me.webadd13.Name = "webadd13"
         Me.webadd13.Size = New System.Drawing.Size(377, 24)
         Me.webadd13.TabIndex = 56
@@ -567,7 +563,6 @@ Partial Class 自定义网址
         Me.webadd14.ForeColor = System.Drawing.Color.Gray
         Me.webadd14.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd14.Location = New System.Drawing.Point(357, 508)
-        Me.webadd14.MaxLength = 32767
         Me.webadd14.Name = "webadd14"
         Me.webadd14.Size = New System.Drawing.Size(377, 24)
         Me.webadd14.TabIndex = 56
@@ -589,7 +584,6 @@ Partial Class 自定义网址
         Me.webadd15.ForeColor = System.Drawing.Color.Gray
         Me.webadd15.ImeMode = System.Windows.Forms.ImeMode.[On]
         Me.webadd15.Location = New System.Drawing.Point(357, 541)
-        Me.webadd15.MaxLength = 32767
         Me.webadd15.Name = "webadd15"
         Me.webadd15.Size = New System.Drawing.Size(377, 24)
         Me.webadd15.TabIndex = 56
