@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Net
-
 Public Class 自定义网址
 #Region "当程序启动时，读取当前目录下的配置文件"
     '///////////////常量/////////////////////////////////
